@@ -72,3 +72,31 @@ Public Interface cBASSteelUCompResult
     ' Get Longitudinal stress at SuperCut Girder
     <System.Runtime.InteropServices.DispId(3)> Function BridgeSuperCutLongitStressGirder(ByVal Name As String, ByVal CutIndex As Integer, ByVal GirderIndex As Integer, ByVal GirderPart As Integer, ByVal StressAveraging As Double, ByRef StressInSlab() As Integer, ByVal PointIndex As Integer, ByRef NumberResults As Integer, ByRef LoadCase() As String, ByRef StepType() As String, ByRef StepNum() As Double, ByRef Stress() As Double) As Integer
 End Interface
+
+''' <summary>
+''' Reached through cBridgeAdvancedSuper.BASConcBox. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("da18b513-b3f4-420a-862f-f1154c6f7ee8")> _
+Public Interface cBASConcBox
+End Interface
+
+''' <summary>
+''' Reached through cBridgeAdvancedSuper.BASConcBox2. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("7107ad97-4020-4331-a96b-74a7a05778f7")> _
+Public Interface cBASConcBox2
+End Interface
+
+''' <summary>
+''' Reached through cBridgeAdvancedSuper.BASPrecastComp. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("5a112ac3-6180-48de-a81a-a7f5f99e002b")> _
+Public Interface cBASPrecastComp
+End Interface
+
+''' <summary>
+''' Reached through cBridgeAdvancedSuper.BASSteelIComp. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("10867988-ec5e-4d04-a4b2-42702059e714")> _
+Public Interface cBASSteelIComp
+End Interface

@@ -73,3 +73,31 @@ Public Enum eWallSpandrelRebarLayerType
 	<DispId(4)> Vertical_Ties_Distributed = 4
 	<DispId(5)> Diagonal_Each = 5
 End Enum
+
+<Guid("45848297-8d16-44d7-a9d3-ae77c8943849")> _
+Public Enum eItemType
+	<DispId(1)> Objects = 0
+End Enum
+
+<Guid("8f489b16-8971-4b03-9ea6-1938bbdc851b")> _
+Public Enum eConstraintAxis
+	<DispId(1)> AutoAxis = 0
+End Enum
+
+<Guid("948bf002-d0e4-42f6-ad2d-5de7c9a24369")> _
+Public Enum eConstraintType
+	''' <summary>
+	''' The zero value, which cConstraint.Count takes when ConstraintType is omitted.
+	''' </summary>
+	<DispId(1)> NotSpecified = 0
+End Enum
+
+<Guid("72114413-3f1a-4cb7-b4d5-66e7161a8cf9")> _
+Public Enum eBridgeObjectUserPointType
+	<DispId(1)> General = 0
+End Enum
+
+<Guid("a269497b-f0fd-43a5-82bf-b08b29656abf")> _
+Public Enum eBridgeObjectType
+	<DispId(1)> Standard = 0
+End Enum

@@ -188,6 +188,34 @@ Friend Class wBDRS_CJ_D62_04_CBoxCrkPrin
     End Sub
 End Class
 ''' <summary>
+''' Has both capacity and demand pairs, all four forwarded without change.
+''' </summary>
+Friend Class wBDRS_CJ_D62_04_CBoxCrkStr
+    Inherits cWrapper(Of cBDRS_CJ_D62_04_CBoxCrkStr)
+    Implements cBDRS_CJ_D62_04_CBoxCrkStr
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxCrkStr.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetDemandParam(RequestName As String, DemandName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxCrkStr.GetDemandParam
+        Return ObjInner.GetDemandParam(RequestName, DemandName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxCrkStr.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetDemandParam(RequestName As String, DemandName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxCrkStr.SetDemandParam
+        Return ObjInner.SetDemandParam(RequestName, DemandName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
 ''' Capacity get and set only. There are no demand or String members in this class.
 ''' </summary>
 Friend Class wBDRS_CJ_D62_04_CBoxCrkWth
@@ -293,6 +321,34 @@ Friend Class wBDRS_CJ_D62_04_CBoxShear
     ''' </summary>
     Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_CJ_D62_04_CBoxShear.SetCapacityParamString
         Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Has both capacity and demand pairs, all four forwarded without change.
+''' </summary>
+Friend Class wBDRS_CJ_D62_04_CBoxStress
+    Inherits cWrapper(Of cBDRS_CJ_D62_04_CBoxStress)
+    Implements cBDRS_CJ_D62_04_CBoxStress
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxStress.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetDemandParam(RequestName As String, DemandName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxStress.GetDemandParam
+        Return ObjInner.GetDemandParam(RequestName, DemandName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxStress.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetDemandParam(RequestName As String, DemandName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_CJ_D62_04_CBoxStress.SetDemandParam
+        Return ObjInner.SetDemandParam(RequestName, DemandName, Item, Value)
     End Function
 
 
@@ -869,6 +925,508 @@ Friend Class wBDRS_IRC2010_SteelUCompConstructibility
     End Function
 
     Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompConstructibility.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Has both capacity and demand pairs, all four forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2010_SteelUCompConstructibilityNonStgd
+    Inherits cWrapper(Of cBDRS_IRC2010_SteelUCompConstructibilityNonStgd)
+    Implements cBDRS_IRC2010_SteelUCompConstructibilityNonStgd
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompConstructibilityNonStgd.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetDemandParam(RequestName As String, DemandName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompConstructibilityNonStgd.GetDemandParam
+        Return ObjInner.GetDemandParam(RequestName, DemandName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompConstructibilityNonStgd.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetDemandParam(RequestName As String, DemandName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompConstructibilityNonStgd.SetDemandParam
+        Return ObjInner.SetDemandParam(RequestName, DemandName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2010_SteelUCompRebar
+    Inherits cWrapper(Of cBDRS_IRC2010_SteelUCompRebar)
+    Implements cBDRS_IRC2010_SteelUCompRebar
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompRebar.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompRebar.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2010_SteelUCompService
+    Inherits cWrapper(Of cBDRS_IRC2010_SteelUCompService)
+    Implements cBDRS_IRC2010_SteelUCompService
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompService.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompService.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2010_SteelUCompStrength
+    Inherits cWrapper(Of cBDRS_IRC2010_SteelUCompStrength)
+    Implements cBDRS_IRC2010_SteelUCompStrength
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompStrength.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2010_SteelUCompStrength.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2011_CBox2Flex
+    Inherits cWrapper(Of cBDRS_IRC2011_CBox2Flex)
+    Implements cBDRS_IRC2011_CBox2Flex
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_CBox2Flex.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_CBox2Flex.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Offers String-valued capacity parameters beside the Double ones, all four forwarded without
+''' change.
+''' </summary>
+Friend Class wBDRS_IRC2011_CBox2Shr
+    Inherits cWrapper(Of cBDRS_IRC2011_CBox2Shr)
+    Implements cBDRS_IRC2011_CBox2Shr
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_CBox2Shr.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetCapacityParamString(RequestName As String, Item As Integer, ByRef Value As String) As Integer Implements cBDRS_IRC2011_CBox2Shr.GetCapacityParamString
+        Return ObjInner.GetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_CBox2Shr.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_IRC2011_CBox2Shr.SetCapacityParamString
+        Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2011_CBox2Str
+    Inherits cWrapper(Of cBDRS_IRC2011_CBox2Str)
+    Implements cBDRS_IRC2011_CBox2Str
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_CBox2Str.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_CBox2Str.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2011_CBoxFlex
+    Inherits cWrapper(Of cBDRS_IRC2011_CBoxFlex)
+    Implements cBDRS_IRC2011_CBoxFlex
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_CBoxFlex.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_CBoxFlex.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Offers String-valued capacity parameters beside the Double ones, all four forwarded without
+''' change.
+''' </summary>
+Friend Class wBDRS_IRC2011_CBoxShr
+    Inherits cWrapper(Of cBDRS_IRC2011_CBoxShr)
+    Implements cBDRS_IRC2011_CBoxShr
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_CBoxShr.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetCapacityParamString(RequestName As String, Item As Integer, ByRef Value As String) As Integer Implements cBDRS_IRC2011_CBoxShr.GetCapacityParamString
+        Return ObjInner.GetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_CBoxShr.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_IRC2011_CBoxShr.SetCapacityParamString
+        Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2011_CBoxStr
+    Inherits cWrapper(Of cBDRS_IRC2011_CBoxStr)
+    Implements cBDRS_IRC2011_CBoxStr
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_CBoxStr.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_CBoxStr.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2011_PCCompFlex
+    Inherits cWrapper(Of cBDRS_IRC2011_PCCompFlex)
+    Implements cBDRS_IRC2011_PCCompFlex
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_PCCompFlex.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_PCCompFlex.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Offers String-valued capacity parameters beside the Double ones, all four forwarded without
+''' change.
+''' </summary>
+Friend Class wBDRS_IRC2011_PCCompShr
+    Inherits cWrapper(Of cBDRS_IRC2011_PCCompShr)
+    Implements cBDRS_IRC2011_PCCompShr
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_PCCompShr.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetCapacityParamString(RequestName As String, Item As Integer, ByRef Value As String) As Integer Implements cBDRS_IRC2011_PCCompShr.GetCapacityParamString
+        Return ObjInner.GetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_PCCompShr.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_IRC2011_PCCompShr.SetCapacityParamString
+        Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_IRC2011_PCCompStr
+    Inherits cWrapper(Of cBDRS_IRC2011_PCCompStr)
+    Implements cBDRS_IRC2011_PCCompStr
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_IRC2011_PCCompStr.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_IRC2011_PCCompStr.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_CBox2Flexure
+    Inherits cWrapper(Of cBDRS_RussianSNiP_CBox2Flexure)
+    Implements cBDRS_RussianSNiP_CBox2Flexure
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_CBox2Flexure.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_CBox2Flexure.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Offers String-valued capacity parameters beside the Double ones, all four forwarded without
+''' change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_CBox2Shear
+    Inherits cWrapper(Of cBDRS_RussianSNiP_CBox2Shear)
+    Implements cBDRS_RussianSNiP_CBox2Shear
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_CBox2Shear.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetCapacityParamString(RequestName As String, Item As Integer, ByRef Value As String) As Integer Implements cBDRS_RussianSNiP_CBox2Shear.GetCapacityParamString
+        Return ObjInner.GetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_CBox2Shear.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_RussianSNiP_CBox2Shear.SetCapacityParamString
+        Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_CBox2Stress
+    Inherits cWrapper(Of cBDRS_RussianSNiP_CBox2Stress)
+    Implements cBDRS_RussianSNiP_CBox2Stress
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_CBox2Stress.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_CBox2Stress.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_CBoxFlexure
+    Inherits cWrapper(Of cBDRS_RussianSNiP_CBoxFlexure)
+    Implements cBDRS_RussianSNiP_CBoxFlexure
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_CBoxFlexure.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_CBoxFlexure.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Offers String-valued capacity parameters beside the Double ones, all four forwarded without
+''' change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_CBoxShear
+    Inherits cWrapper(Of cBDRS_RussianSNiP_CBoxShear)
+    Implements cBDRS_RussianSNiP_CBoxShear
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_CBoxShear.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetCapacityParamString(RequestName As String, Item As Integer, ByRef Value As String) As Integer Implements cBDRS_RussianSNiP_CBoxShear.GetCapacityParamString
+        Return ObjInner.GetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_CBoxShear.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_RussianSNiP_CBoxShear.SetCapacityParamString
+        Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_CBoxStress
+    Inherits cWrapper(Of cBDRS_RussianSNiP_CBoxStress)
+    Implements cBDRS_RussianSNiP_CBoxStress
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_CBoxStress.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_CBoxStress.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_PCCompFlexure
+    Inherits cWrapper(Of cBDRS_RussianSNiP_PCCompFlexure)
+    Implements cBDRS_RussianSNiP_PCCompFlexure
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_PCCompFlexure.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_PCCompFlexure.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Offers String-valued capacity parameters beside the Double ones, all four forwarded without
+''' change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_PCCompShear
+    Inherits cWrapper(Of cBDRS_RussianSNiP_PCCompShear)
+    Implements cBDRS_RussianSNiP_PCCompShear
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_PCCompShear.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function GetCapacityParamString(RequestName As String, Item As Integer, ByRef Value As String) As Integer Implements cBDRS_RussianSNiP_PCCompShear.GetCapacityParamString
+        Return ObjInner.GetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_PCCompShear.SetCapacityParam
+        Return ObjInner.SetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParamString(RequestName As String, Item As Integer, Value As String) As Integer Implements cBDRS_RussianSNiP_PCCompShear.SetCapacityParamString
+        Return ObjInner.SetCapacityParamString(RequestName, Item, Value)
+    End Function
+
+
+    Public Sub New(channelName As String)
+        MyBase.New(channelName)
+    End Sub
+End Class
+''' <summary>
+''' Capacity get and set only, forwarded without change.
+''' </summary>
+Friend Class wBDRS_RussianSNiP_PCCompStress
+    Inherits cWrapper(Of cBDRS_RussianSNiP_PCCompStress)
+    Implements cBDRS_RussianSNiP_PCCompStress
+
+    Private Function GetCapacityParam(RequestName As String, Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_RussianSNiP_PCCompStress.GetCapacityParam
+        Return ObjInner.GetCapacityParam(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCapacityParam(RequestName As String, Item As Integer, Value As Double) As Integer Implements cBDRS_RussianSNiP_PCCompStress.SetCapacityParam
         Return ObjInner.SetCapacityParam(RequestName, Item, Value)
     End Function
 

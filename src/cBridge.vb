@@ -134,3 +134,24 @@ Public Interface cBridge
     Function DeleteUserPoints(ByVal Name As String, ByVal SpanName As String, Optional ByVal Type As eBridgeObjectUserPointType = eBridgeObjectUserPointType.General) As Integer
 
 End Interface
+
+''' <summary>
+''' Reached through cBridge.SuperSection. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("a3098b04-bca6-4873-acf9-6e92b490983a")> _
+Public Interface cBridgeSection
+End Interface
+
+''' <summary>
+''' Reached through cBridge.BridgeGroup. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("234813f3-08aa-4554-a9ce-876c86da3838")> _
+Public Interface cBridgeGroup
+End Interface
+
+''' <summary>
+''' Reached through cBridge.BridgeTendon. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("cd991dbf-253a-4fa7-85d6-3ed51ba33eec")> _
+Public Interface cBridgeTendon
+End Interface

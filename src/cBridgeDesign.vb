@@ -69,3 +69,10 @@ Public Interface cBridgeDesign
     ReadOnly Property RussianSNiP() As cBD_RussianSNiP
 
 End Interface
+
+''' <summary>
+''' Reached through cBridgeDesign.Request. No member is called yet.
+''' </summary>
+<System.Runtime.InteropServices.Guid("0a5fa6a7-aabb-48b4-bb61-939cb3efa92e")> _
+Public Interface cBridgeDesignRequest
+End Interface
