@@ -1,3 +1,686 @@
+''' <summary>
+''' AASHTO LRFD 2007 check group. Every child is built once, right after the base, on this object's
+''' channel, so a property returns the same instance on every read.
+''' </summary>
+Friend Class wBDRS_AASHTO_LRFD_2007
+    Inherits cWrapper(Of cBDRS_AASHTO_LRFD_2007)
+    Implements cBDRS_AASHTO_LRFD_2007
+
+    Private m_ConcBoxFlexure As wBDRS_AA_L_07_CBoxFlex
+    Private m_ConcBoxFlexureRating As wBDRS_AA_L_07_CBoxFlexRt
+    Private m_ConcBoxMinBarRating As wBDRS_AA_L_07_CBoxMinBarRt
+    Private m_ConcBoxPrincipal As wBDRS_AA_L_07_CBoxPrin
+    Private m_ConcBoxShear As wBDRS_AA_L_07_CBoxShear
+    Private m_ConcBoxShearRating As wBDRS_AA_L_07_CBoxShearRt
+    Private m_ConcBoxStress As wBDRS_AA_L_07_CBoxStress
+    Private m_ConcBox2Flexure As wBDRS_AA_L_07_CBox2Flex
+    Private m_ConcBox2FlexureRating As wBDRS_AA_L_07_CBox2FlexRt
+    Private m_ConcBox2MinBarRating As wBDRS_AA_L_07_CBox2MinBarRt
+    Private m_ConcBox2Shear As wBDRS_AA_L_07_CBox2Shear
+    Private m_ConcBox2ShearRating As wBDRS_AA_L_07_CBox2ShearRt
+    Private m_ConcBox2Stress As wBDRS_AA_L_07_CBox2Stress
+    Private m_PrecastCompFlexure As wBDRS_AA_L_07_PCCompFlex
+    Private m_PrecastCompFlexureRating As wBDRS_AA_L_07_PCCFlexRt
+    Private m_PrecastCompMinBarRating As wBDRS_AA_L_07_PCCMinBarRt
+    Private m_PrecastCompShear As wBDRS_AA_L_07_PCCompShear
+    Private m_PrecastCompShearRating As wBDRS_AA_L_07_PCCShearRt
+    Private m_PrecastCompStress As wBDRS_AA_L_07_PCCompStress
+    Private m_SteelICompConstruct As wBDRS_AA_L_07_SICompConstr
+    Private m_SteelICompConstructNonStgd As wBDRS_AA_L_07_SICompConstNS
+    Private m_SteelICompService As wBDRS_AA_L_07_SICompServ
+    Private m_SteelICompServiceRating As wBDRS_AA_L_07_SICompServRt
+    Private m_SteelICompStrength As wBDRS_AA_L_07_SICompStr
+    Private m_SteelICompStrengthRating As wBDRS_AA_L_07_SICompStrRt
+    Private m_SteelINonCompServiceRating As wBDRS_AA_L_07_SINCompServRt
+    Private m_SteelINonCompStrengthRating As wBDRS_AA_L_07_SINCompStrRt
+    Private m_SteelUCompConstruct As wBDRS_AA_L_07_SUCompConstr
+    Private m_SteelUCompConstructNonStgd As wBDRS_AA_L_07_SUCompConstNS
+    Private m_SteelUCompService As wBDRS_AA_L_07_SUCompServ
+    Private m_SteelUCompStrength As wBDRS_AA_L_07_SUCompStr
+
+    Private ReadOnly Property ConcBoxFlexure() As cBDRS_AA_L_07_CBoxFlex Implements cBDRS_AASHTO_LRFD_2007.ConcBoxFlexure
+        Get
+            Return m_ConcBoxFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxFlexureRating() As cBDRS_AA_L_07_CBoxFlexRt Implements cBDRS_AASHTO_LRFD_2007.ConcBoxFlexureRating
+        Get
+            Return m_ConcBoxFlexureRating
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxMinBarRating() As cBDRS_AA_L_07_CBoxMinBarRt Implements cBDRS_AASHTO_LRFD_2007.ConcBoxMinBarRating
+        Get
+            Return m_ConcBoxMinBarRating
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxPrincipal() As cBDRS_AA_L_07_CBoxPrin Implements cBDRS_AASHTO_LRFD_2007.ConcBoxPrincipal
+        Get
+            Return m_ConcBoxPrincipal
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxShear() As cBDRS_AA_L_07_CBoxShear Implements cBDRS_AASHTO_LRFD_2007.ConcBoxShear
+        Get
+            Return m_ConcBoxShear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxShearRating() As cBDRS_AA_L_07_CBoxShearRt Implements cBDRS_AASHTO_LRFD_2007.ConcBoxShearRating
+        Get
+            Return m_ConcBoxShearRating
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxStress() As cBDRS_AA_L_07_CBoxStress Implements cBDRS_AASHTO_LRFD_2007.ConcBoxStress
+        Get
+            Return m_ConcBoxStress
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Flexure() As cBDRS_AA_L_07_CBox2Flex Implements cBDRS_AASHTO_LRFD_2007.ConcBox2Flexure
+        Get
+            Return m_ConcBox2Flexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2FlexureRating() As cBDRS_AA_L_07_CBox2FlexRt Implements cBDRS_AASHTO_LRFD_2007.ConcBox2FlexureRating
+        Get
+            Return m_ConcBox2FlexureRating
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2MinBarRating() As cBDRS_AA_L_07_CBox2MinBarRt Implements cBDRS_AASHTO_LRFD_2007.ConcBox2MinBarRating
+        Get
+            Return m_ConcBox2MinBarRating
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Shear() As cBDRS_AA_L_07_CBox2Shear Implements cBDRS_AASHTO_LRFD_2007.ConcBox2Shear
+        Get
+            Return m_ConcBox2Shear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2ShearRating() As cBDRS_AA_L_07_CBox2ShearRt Implements cBDRS_AASHTO_LRFD_2007.ConcBox2ShearRating
+        Get
+            Return m_ConcBox2ShearRating
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Stress() As cBDRS_AA_L_07_CBox2Stress Implements cBDRS_AASHTO_LRFD_2007.ConcBox2Stress
+        Get
+            Return m_ConcBox2Stress
+        End Get
+    End Property
+
+    Private Function GetCheckType(ByVal RequestName As String, ByRef CheckType As Integer) As Integer Implements cBDRS_AASHTO_LRFD_2007.GetCheckType
+        Return ObjInner.GetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function GetLiveLoadDistrib(ByVal RequestName As String, ByVal Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_AASHTO_LRFD_2007.GetLiveLoadDistrib
+        Return ObjInner.GetLiveLoadDistrib(RequestName, Item, Value)
+    End Function
+
+    Private ReadOnly Property PrecastCompFlexure() As cBDRS_AA_L_07_PCCompFlex Implements cBDRS_AASHTO_LRFD_2007.PrecastCompFlexure
+        Get
+            Return m_PrecastCompFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompFlexureRating() As cBDRS_AA_L_07_PCCFlexRt Implements cBDRS_AASHTO_LRFD_2007.PrecastCompFlexureRating
+        Get
+            Return m_PrecastCompFlexureRating
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompMinBarRating() As cBDRS_AA_L_07_PCCMinBarRt Implements cBDRS_AASHTO_LRFD_2007.PrecastCompMinBarRating
+        Get
+            Return m_PrecastCompMinBarRating
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompShear() As cBDRS_AA_L_07_PCCompShear Implements cBDRS_AASHTO_LRFD_2007.PrecastCompShear
+        Get
+            Return m_PrecastCompShear
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompShearRating() As cBDRS_AA_L_07_PCCShearRt Implements cBDRS_AASHTO_LRFD_2007.PrecastCompShearRating
+        Get
+            Return m_PrecastCompShearRating
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompStress() As cBDRS_AA_L_07_PCCompStress Implements cBDRS_AASHTO_LRFD_2007.PrecastCompStress
+        Get
+            Return m_PrecastCompStress
+        End Get
+    End Property
+
+    Private Function SetCheckType(ByVal RequestName As String, ByVal CheckType As Integer) As Integer Implements cBDRS_AASHTO_LRFD_2007.SetCheckType
+        Return ObjInner.SetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function SetLiveLoadDistrib(ByVal RequestName As String, ByVal Item As Integer, ByVal Value As Double) As Integer Implements cBDRS_AASHTO_LRFD_2007.SetLiveLoadDistrib
+        Return ObjInner.SetLiveLoadDistrib(RequestName, Item, Value)
+    End Function
+
+    Private ReadOnly Property SteelICompConstruct() As cBDRS_AA_L_07_SICompConstr Implements cBDRS_AASHTO_LRFD_2007.SteelICompConstruct
+        Get
+            Return m_SteelICompConstruct
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompConstructNonStgd() As cBDRS_AA_L_07_SICompConstNS Implements cBDRS_AASHTO_LRFD_2007.SteelICompConstructNonStgd
+        Get
+            Return m_SteelICompConstructNonStgd
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompService() As cBDRS_AA_L_07_SICompServ Implements cBDRS_AASHTO_LRFD_2007.SteelICompService
+        Get
+            Return m_SteelICompService
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompServiceRating() As cBDRS_AA_L_07_SICompServRt Implements cBDRS_AASHTO_LRFD_2007.SteelICompServiceRating
+        Get
+            Return m_SteelICompServiceRating
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompStrength() As cBDRS_AA_L_07_SICompStr Implements cBDRS_AASHTO_LRFD_2007.SteelICompStrength
+        Get
+            Return m_SteelICompStrength
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompStrengthRating() As cBDRS_AA_L_07_SICompStrRt Implements cBDRS_AASHTO_LRFD_2007.SteelICompStrengthRating
+        Get
+            Return m_SteelICompStrengthRating
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelINonCompServiceRating() As cBDRS_AA_L_07_SINCompServRt Implements cBDRS_AASHTO_LRFD_2007.SteelINonCompServiceRating
+        Get
+            Return m_SteelINonCompServiceRating
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelINonCompStrengthRating() As cBDRS_AA_L_07_SINCompStrRt Implements cBDRS_AASHTO_LRFD_2007.SteelINonCompStrengthRating
+        Get
+            Return m_SteelINonCompStrengthRating
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompConstruct() As cBDRS_AA_L_07_SUCompConstr Implements cBDRS_AASHTO_LRFD_2007.SteelUCompConstruct
+        Get
+            Return m_SteelUCompConstruct
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompConstructNonStgd() As cBDRS_AA_L_07_SUCompConstNS Implements cBDRS_AASHTO_LRFD_2007.SteelUCompConstructNonStgd
+        Get
+            Return m_SteelUCompConstructNonStgd
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompService() As cBDRS_AA_L_07_SUCompServ Implements cBDRS_AASHTO_LRFD_2007.SteelUCompService
+        Get
+            Return m_SteelUCompService
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompStrength() As cBDRS_AA_L_07_SUCompStr Implements cBDRS_AASHTO_LRFD_2007.SteelUCompStrength
+        Get
+            Return m_SteelUCompStrength
+        End Get
+    End Property
+
+    Public Sub New(ByVal channelName As String)
+        MyBase.New(channelName)
+        m_ConcBoxFlexure = New wBDRS_AA_L_07_CBoxFlex(channelName)
+        m_ConcBoxFlexureRating = New wBDRS_AA_L_07_CBoxFlexRt(channelName)
+        m_ConcBoxMinBarRating = New wBDRS_AA_L_07_CBoxMinBarRt(channelName)
+        m_ConcBoxPrincipal = New wBDRS_AA_L_07_CBoxPrin(channelName)
+        m_ConcBoxShear = New wBDRS_AA_L_07_CBoxShear(channelName)
+        m_ConcBoxShearRating = New wBDRS_AA_L_07_CBoxShearRt(channelName)
+        m_ConcBoxStress = New wBDRS_AA_L_07_CBoxStress(channelName)
+        m_ConcBox2Flexure = New wBDRS_AA_L_07_CBox2Flex(channelName)
+        m_ConcBox2FlexureRating = New wBDRS_AA_L_07_CBox2FlexRt(channelName)
+        m_ConcBox2MinBarRating = New wBDRS_AA_L_07_CBox2MinBarRt(channelName)
+        m_ConcBox2Shear = New wBDRS_AA_L_07_CBox2Shear(channelName)
+        m_ConcBox2ShearRating = New wBDRS_AA_L_07_CBox2ShearRt(channelName)
+        m_ConcBox2Stress = New wBDRS_AA_L_07_CBox2Stress(channelName)
+        m_PrecastCompFlexure = New wBDRS_AA_L_07_PCCompFlex(channelName)
+        m_PrecastCompFlexureRating = New wBDRS_AA_L_07_PCCFlexRt(channelName)
+        m_PrecastCompMinBarRating = New wBDRS_AA_L_07_PCCMinBarRt(channelName)
+        m_PrecastCompShear = New wBDRS_AA_L_07_PCCompShear(channelName)
+        m_PrecastCompShearRating = New wBDRS_AA_L_07_PCCShearRt(channelName)
+        m_PrecastCompStress = New wBDRS_AA_L_07_PCCompStress(channelName)
+        m_SteelICompConstruct = New wBDRS_AA_L_07_SICompConstr(channelName)
+        m_SteelICompConstructNonStgd = New wBDRS_AA_L_07_SICompConstNS(channelName)
+        m_SteelICompService = New wBDRS_AA_L_07_SICompServ(channelName)
+        m_SteelICompServiceRating = New wBDRS_AA_L_07_SICompServRt(channelName)
+        m_SteelICompStrength = New wBDRS_AA_L_07_SICompStr(channelName)
+        m_SteelICompStrengthRating = New wBDRS_AA_L_07_SICompStrRt(channelName)
+        m_SteelINonCompServiceRating = New wBDRS_AA_L_07_SINCompServRt(channelName)
+        m_SteelINonCompStrengthRating = New wBDRS_AA_L_07_SINCompStrRt(channelName)
+        m_SteelUCompConstruct = New wBDRS_AA_L_07_SUCompConstr(channelName)
+        m_SteelUCompConstructNonStgd = New wBDRS_AA_L_07_SUCompConstNS(channelName)
+        m_SteelUCompService = New wBDRS_AA_L_07_SUCompServ(channelName)
+        m_SteelUCompStrength = New wBDRS_AA_L_07_SUCompStr(channelName)
+    End Sub
+End Class
+
+
+''' <summary>
+''' AASHTO STD 2002 check group. Like the JTG group it has check type only, with no live load
+''' distribution calls.
+''' </summary>
+Friend Class wBDRS_AASHTO_STD_2002
+    Inherits cWrapper(Of cBDRS_AASHTO_STD_2002)
+    Implements cBDRS_AASHTO_STD_2002
+
+    Private m_ConcBoxFlexure As wBDRS_AA_S_02_CBoxFlex
+    Private m_ConcBoxPrincipal As wBDRS_AA_S_02_CBoxPrin
+    Private m_ConcBoxShear As wBDRS_AA_S_02_CBoxShear
+    Private m_ConcBoxStress As wBDRS_AA_S_02_CBoxStress
+
+    Private ReadOnly Property ConcBoxFlexure() As cBDRS_AA_S_02_CBoxFlex Implements cBDRS_AASHTO_STD_2002.ConcBoxFlexure
+        Get
+            Return m_ConcBoxFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxPrincipal() As cBDRS_AA_S_02_CBoxPrin Implements cBDRS_AASHTO_STD_2002.ConcBoxPrincipal
+        Get
+            Return m_ConcBoxPrincipal
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxShear() As cBDRS_AA_S_02_CBoxShear Implements cBDRS_AASHTO_STD_2002.ConcBoxShear
+        Get
+            Return m_ConcBoxShear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxStress() As cBDRS_AA_S_02_CBoxStress Implements cBDRS_AASHTO_STD_2002.ConcBoxStress
+        Get
+            Return m_ConcBoxStress
+        End Get
+    End Property
+
+    Private Function GetCheckType(ByVal RequestName As String, ByRef CheckType As Integer) As Integer Implements cBDRS_AASHTO_STD_2002.GetCheckType
+        Return ObjInner.GetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function SetCheckType(ByVal RequestName As String, ByVal CheckType As Integer) As Integer Implements cBDRS_AASHTO_STD_2002.SetCheckType
+        Return ObjInner.SetCheckType(RequestName, CheckType)
+    End Function
+
+    Public Sub New(ByVal channelName As String)
+        MyBase.New(channelName)
+        m_ConcBoxFlexure = New wBDRS_AA_S_02_CBoxFlex(channelName)
+        m_ConcBoxPrincipal = New wBDRS_AA_S_02_CBoxPrin(channelName)
+        m_ConcBoxShear = New wBDRS_AA_S_02_CBoxShear(channelName)
+        m_ConcBoxStress = New wBDRS_AA_S_02_CBoxStress(channelName)
+    End Sub
+End Class
+
+
+''' <summary>
+''' CAN/CSA S6-06 check group. Its children mix the CANCSAS606, CSAS606 and CANCSA_S6_06 wrapper
+''' types because the interface declares its properties with those interfaces.
+''' </summary>
+Friend Class wBDRS_CAN_CSA_S6_06
+    Inherits cWrapper(Of cBDRS_CAN_CSA_S6_06)
+    Implements cBDRS_CAN_CSA_S6_06
+
+    Private m_SteelICompConstruct As wBDRS_CSAS606_SICompCnstr
+    Private m_SteelICompConstructNonStgd As wBDRS_CSAS606_SICompCnstNS
+    Private m_SteelICompService As wBDRS_CSAS606_SICompServ
+    Private m_SteelICompStrength As wBDRS_CSAS606_SICompStr
+    Private m_PrecastCompFlexure As wBDRS_CANCSAS606_PCCompFlex
+    Private m_PrecastCompShear As wBDRS_CANCSAS606_PCCompShr
+    Private m_PrecastCompStress As wBDRS_CANCSAS606_PCCompStr
+    Private m_ConcBoxFlexure As wBDRS_CANCSAS606_CBoxFlex
+    Private m_ConcBoxShear As wBDRS_CANCSAS606_CBoxShr
+    Private m_ConcBoxStress As wBDRS_CANCSAS606_CBoxStr
+    Private m_ConcBox2Flexure As wBDRS_CANCSAS606_CBox2Flex
+    Private m_ConcBox2Shear As wBDRS_CANCSAS606_CBox2Shr
+    Private m_ConcBox2Stress As wBDRS_CANCSAS606_CBox2Str
+    Private m_SteelUCompConstruct As wBDRS_CANCSA_S6_06_SteelUCompConstructibility
+    Private m_SteelUCompConstructNonStgd As wBDRS_CANCSA_S6_06_SteelUCompConstructibilityNonStgd
+    Private m_SteelUCompService As wBDRS_CANCSA_S6_06_SteelUCompService
+    Private m_SteelUCompStrength As wBDRS_CANCSA_S6_06_SteelUCompStrength
+
+    Private Function GetCheckType(ByVal RequestName As String, ByRef CheckType As Integer) As Integer Implements cBDRS_CAN_CSA_S6_06.GetCheckType
+        Return ObjInner.GetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function GetLiveLoadDistrib(ByVal RequestName As String, ByVal Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_CAN_CSA_S6_06.GetLiveLoadDistrib
+        Return ObjInner.GetLiveLoadDistrib(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCheckType(ByVal RequestName As String, ByVal CheckType As Integer) As Integer Implements cBDRS_CAN_CSA_S6_06.SetCheckType
+        Return ObjInner.SetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function SetLiveLoadDistrib(ByVal RequestName As String, ByVal Item As Integer, ByVal Value As Double) As Integer Implements cBDRS_CAN_CSA_S6_06.SetLiveLoadDistrib
+        Return ObjInner.SetLiveLoadDistrib(RequestName, Item, Value)
+    End Function
+
+    Private ReadOnly Property SteelICompConstruct() As cBDRS_CSAS606_SICompCnstr Implements cBDRS_CAN_CSA_S6_06.SteelICompConstruct
+        Get
+            Return m_SteelICompConstruct
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompConstructNonStgd() As cBDRS_CSAS606_SICompCnstNS Implements cBDRS_CAN_CSA_S6_06.SteelICompConstructNonStgd
+        Get
+            Return m_SteelICompConstructNonStgd
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompService() As cBDRS_CSAS606_SICompServ Implements cBDRS_CAN_CSA_S6_06.SteelICompService
+        Get
+            Return m_SteelICompService
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompStrength() As cBDRS_CSAS606_SICompStr Implements cBDRS_CAN_CSA_S6_06.SteelICompStrength
+        Get
+            Return m_SteelICompStrength
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompFlexure() As cBDRS_CANCSAS606_PCCompFlex Implements cBDRS_CAN_CSA_S6_06.PrecastCompFlexure
+        Get
+            Return m_PrecastCompFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompShear() As cBDRS_CANCSAS606_PCCompShr Implements cBDRS_CAN_CSA_S6_06.PrecastCompShear
+        Get
+            Return m_PrecastCompShear
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompStress() As cBDRS_CANCSAS606_PCCompStr Implements cBDRS_CAN_CSA_S6_06.PrecastCompStress
+        Get
+            Return m_PrecastCompStress
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxFlexure() As cBDRS_CANCSAS606_CBoxFlex Implements cBDRS_CAN_CSA_S6_06.ConcBoxFlexure
+        Get
+            Return m_ConcBoxFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxShear() As cBDRS_CANCSAS606_CBoxShr Implements cBDRS_CAN_CSA_S6_06.ConcBoxShear
+        Get
+            Return m_ConcBoxShear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxStress() As cBDRS_CANCSAS606_CBoxStr Implements cBDRS_CAN_CSA_S6_06.ConcBoxStress
+        Get
+            Return m_ConcBoxStress
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Flexure() As cBDRS_CANCSAS606_CBox2Flex Implements cBDRS_CAN_CSA_S6_06.ConcBox2Flexure
+        Get
+            Return m_ConcBox2Flexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Shear() As cBDRS_CANCSAS606_CBox2Shr Implements cBDRS_CAN_CSA_S6_06.ConcBox2Shear
+        Get
+            Return m_ConcBox2Shear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Stress() As cBDRS_CANCSAS606_CBox2Str Implements cBDRS_CAN_CSA_S6_06.ConcBox2Stress
+        Get
+            Return m_ConcBox2Stress
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompConstruct() As cBDRS_CANCSA_S6_06_SteelUCompConstructibility Implements cBDRS_CAN_CSA_S6_06.SteelUCompConstruct
+        Get
+            Return m_SteelUCompConstruct
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompConstructNonStgd() As cBDRS_CANCSA_S6_06_SteelUCompConstructibilityNonStgd Implements cBDRS_CAN_CSA_S6_06.SteelUCompConstructNonStgd
+        Get
+            Return m_SteelUCompConstructNonStgd
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompService() As cBDRS_CANCSA_S6_06_SteelUCompService Implements cBDRS_CAN_CSA_S6_06.SteelUCompService
+        Get
+            Return m_SteelUCompService
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompStrength() As cBDRS_CANCSA_S6_06_SteelUCompStrength Implements cBDRS_CAN_CSA_S6_06.SteelUCompStrength
+        Get
+            Return m_SteelUCompStrength
+        End Get
+    End Property
+
+    Public Sub New(ByVal channelName As String)
+        MyBase.New(channelName)
+        m_SteelICompConstruct = New wBDRS_CSAS606_SICompCnstr(channelName)
+        m_SteelICompConstructNonStgd = New wBDRS_CSAS606_SICompCnstNS(channelName)
+        m_SteelICompService = New wBDRS_CSAS606_SICompServ(channelName)
+        m_SteelICompStrength = New wBDRS_CSAS606_SICompStr(channelName)
+        m_PrecastCompFlexure = New wBDRS_CANCSAS606_PCCompFlex(channelName)
+        m_PrecastCompShear = New wBDRS_CANCSAS606_PCCompShr(channelName)
+        m_PrecastCompStress = New wBDRS_CANCSAS606_PCCompStr(channelName)
+        m_ConcBoxFlexure = New wBDRS_CANCSAS606_CBoxFlex(channelName)
+        m_ConcBoxShear = New wBDRS_CANCSAS606_CBoxShr(channelName)
+        m_ConcBoxStress = New wBDRS_CANCSAS606_CBoxStr(channelName)
+        m_ConcBox2Flexure = New wBDRS_CANCSAS606_CBox2Flex(channelName)
+        m_ConcBox2Shear = New wBDRS_CANCSAS606_CBox2Shr(channelName)
+        m_ConcBox2Stress = New wBDRS_CANCSAS606_CBox2Str(channelName)
+        m_SteelUCompConstruct = New wBDRS_CANCSA_S6_06_SteelUCompConstructibility(channelName)
+        m_SteelUCompConstructNonStgd = New wBDRS_CANCSA_S6_06_SteelUCompConstructibilityNonStgd(channelName)
+        m_SteelUCompService = New wBDRS_CANCSA_S6_06_SteelUCompService(channelName)
+        m_SteelUCompStrength = New wBDRS_CANCSA_S6_06_SteelUCompStrength(channelName)
+    End Sub
+End Class
+
+
+''' <summary>
+''' Eurocode check group, with check type, live load distribution and one child per property.
+''' </summary>
+Friend Class wBDRS_EUROCODE
+    Inherits cWrapper(Of cBDRS_EUROCODE)
+    Implements cBDRS_EUROCODE
+
+    Private m_SteelICompConstruct As wBDRS_EUROCODE_SICmpCnstr
+    Private m_SteelICompConstructNonStgd As wBDRS_EUROCODE_SICmpCnstNS
+    Private m_SteelICompRebar As wBDRS_EUROCODE_SICompSrvRb
+    Private m_SteelICompService As wBDRS_EUROCODE_SICompServ
+    Private m_SteelICompStrength As wBDRS_EUROCODE_SICompUlt
+    Private m_PrecastCompFlexure As wBDRS_EUROCODE_PCCompFlex
+    Private m_PrecastCompShear As wBDRS_EUROCODE_PCCompShr
+    Private m_PrecastCompStress As wBDRS_EUROCODE_PCCompStr
+    Private m_ConcBoxFlexure As wBDRS_EUROCODE_CBoxFlex
+    Private m_ConcBoxShear As wBDRS_EUROCODE_CBoxShr
+    Private m_ConcBoxStress As wBDRS_EUROCODE_CBoxStr
+    Private m_ConcBox2Flexure As wBDRS_EUROCODE_CBox2Flex
+    Private m_ConcBox2Shear As wBDRS_EUROCODE_CBox2Shr
+    Private m_ConcBox2Stress As wBDRS_EUROCODE_CBox2Str
+    Private m_SteelUCompConstruct As wBDRS_EUROCODE_SteelUCompConstructibility
+    Private m_SteelUCompConstructNonStgd As wBDRS_EUROCODE_SteelUCompConstructibilityNonStgd
+    Private m_SteelUCompRebar As wBDRS_EUROCODE_SteelUCompServiceRebar
+    Private m_SteelUCompService As wBDRS_EUROCODE_SteelUCompService
+    Private m_SteelUCompStrength As wBDRS_EUROCODE_SteelUCompUltimate
+
+    Private Function GetCheckType(ByVal RequestName As String, ByRef CheckType As Integer) As Integer Implements cBDRS_EUROCODE.GetCheckType
+        Return ObjInner.GetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function GetLiveLoadDistrib(ByVal RequestName As String, ByVal Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_EUROCODE.GetLiveLoadDistrib
+        Return ObjInner.GetLiveLoadDistrib(RequestName, Item, Value)
+    End Function
+
+    Private Function SetCheckType(ByVal RequestName As String, ByVal CheckType As Integer) As Integer Implements cBDRS_EUROCODE.SetCheckType
+        Return ObjInner.SetCheckType(RequestName, CheckType)
+    End Function
+
+    Private Function SetLiveLoadDistrib(ByVal RequestName As String, ByVal Item As Integer, ByVal Value As Double) As Integer Implements cBDRS_EUROCODE.SetLiveLoadDistrib
+        Return ObjInner.SetLiveLoadDistrib(RequestName, Item, Value)
+    End Function
+
+    Private ReadOnly Property SteelICompConstruct() As cBDRS_EUROCODE_SICmpCnstr Implements cBDRS_EUROCODE.SteelICompConstruct
+        Get
+            Return m_SteelICompConstruct
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompConstructNonStgd() As cBDRS_EUROCODE_SICmpCnstNS Implements cBDRS_EUROCODE.SteelICompConstructNonStgd
+        Get
+            Return m_SteelICompConstructNonStgd
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompRebar() As cBDRS_EUROCODE_SICompSrvRb Implements cBDRS_EUROCODE.SteelICompRebar
+        Get
+            Return m_SteelICompRebar
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompService() As cBDRS_EUROCODE_SICompServ Implements cBDRS_EUROCODE.SteelICompService
+        Get
+            Return m_SteelICompService
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelICompStrength() As cBDRS_EUROCODE_SICompUlt Implements cBDRS_EUROCODE.SteelICompStrength
+        Get
+            Return m_SteelICompStrength
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompFlexure() As cBDRS_EUROCODE_PCCompFlex Implements cBDRS_EUROCODE.PrecastCompFlexure
+        Get
+            Return m_PrecastCompFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompShear() As cBDRS_EUROCODE_PCCompShr Implements cBDRS_EUROCODE.PrecastCompShear
+        Get
+            Return m_PrecastCompShear
+        End Get
+    End Property
+
+    Private ReadOnly Property PrecastCompStress() As cBDRS_EUROCODE_PCCompStr Implements cBDRS_EUROCODE.PrecastCompStress
+        Get
+            Return m_PrecastCompStress
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxFlexure() As cBDRS_EUROCODE_CBoxFlex Implements cBDRS_EUROCODE.ConcBoxFlexure
+        Get
+            Return m_ConcBoxFlexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxShear() As cBDRS_EUROCODE_CBoxShr Implements cBDRS_EUROCODE.ConcBoxShear
+        Get
+            Return m_ConcBoxShear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBoxStress() As cBDRS_EUROCODE_CBoxStr Implements cBDRS_EUROCODE.ConcBoxStress
+        Get
+            Return m_ConcBoxStress
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Flexure() As cBDRS_EUROCODE_CBox2Flex Implements cBDRS_EUROCODE.ConcBox2Flexure
+        Get
+            Return m_ConcBox2Flexure
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Shear() As cBDRS_EUROCODE_CBox2Shr Implements cBDRS_EUROCODE.ConcBox2Shear
+        Get
+            Return m_ConcBox2Shear
+        End Get
+    End Property
+
+    Private ReadOnly Property ConcBox2Stress() As cBDRS_EUROCODE_CBox2Str Implements cBDRS_EUROCODE.ConcBox2Stress
+        Get
+            Return m_ConcBox2Stress
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompConstruct() As cBDRS_EUROCODE_SteelUCompConstructibility Implements cBDRS_EUROCODE.SteelUCompConstruct
+        Get
+            Return m_SteelUCompConstruct
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompConstructNonStgd() As cBDRS_EUROCODE_SteelUCompConstructibilityNonStgd Implements cBDRS_EUROCODE.SteelUCompConstructNonStgd
+        Get
+            Return m_SteelUCompConstructNonStgd
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompRebar() As cBDRS_EUROCODE_SteelUCompServiceRebar Implements cBDRS_EUROCODE.SteelUCompRebar
+        Get
+            Return m_SteelUCompRebar
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompService() As cBDRS_EUROCODE_SteelUCompService Implements cBDRS_EUROCODE.SteelUCompService
+        Get
+            Return m_SteelUCompService
+        End Get
+    End Property
+
+    Private ReadOnly Property SteelUCompStrength() As cBDRS_EUROCODE_SteelUCompUltimate Implements cBDRS_EUROCODE.SteelUCompStrength
+        Get
+            Return m_SteelUCompStrength
+        End Get
+    End Property
+
+    Public Sub New(ByVal channelName As String)
+        MyBase.New(channelName)
+        m_SteelICompConstruct = New wBDRS_EUROCODE_SICmpCnstr(channelName)
+        m_SteelICompConstructNonStgd = New wBDRS_EUROCODE_SICmpCnstNS(channelName)
+        m_SteelICompRebar = New wBDRS_EUROCODE_SICompSrvRb(channelName)
+        m_SteelICompService = New wBDRS_EUROCODE_SICompServ(channelName)
+        m_SteelICompStrength = New wBDRS_EUROCODE_SICompUlt(channelName)
+        m_PrecastCompFlexure = New wBDRS_EUROCODE_PCCompFlex(channelName)
+        m_PrecastCompShear = New wBDRS_EUROCODE_PCCompShr(channelName)
+        m_PrecastCompStress = New wBDRS_EUROCODE_PCCompStr(channelName)
+        m_ConcBoxFlexure = New wBDRS_EUROCODE_CBoxFlex(channelName)
+        m_ConcBoxShear = New wBDRS_EUROCODE_CBoxShr(channelName)
+        m_ConcBoxStress = New wBDRS_EUROCODE_CBoxStr(channelName)
+        m_ConcBox2Flexure = New wBDRS_EUROCODE_CBox2Flex(channelName)
+        m_ConcBox2Shear = New wBDRS_EUROCODE_CBox2Shr(channelName)
+        m_ConcBox2Stress = New wBDRS_EUROCODE_CBox2Str(channelName)
+        m_SteelUCompConstruct = New wBDRS_EUROCODE_SteelUCompConstructibility(channelName)
+        m_SteelUCompConstructNonStgd = New wBDRS_EUROCODE_SteelUCompConstructibilityNonStgd(channelName)
+        m_SteelUCompRebar = New wBDRS_EUROCODE_SteelUCompServiceRebar(channelName)
+        m_SteelUCompService = New wBDRS_EUROCODE_SteelUCompService(channelName)
+        m_SteelUCompStrength = New wBDRS_EUROCODE_SteelUCompUltimate(channelName)
+    End Sub
+End Class
+
+
 Friend Class wBDRS_IRC2011
     Inherits cWrapper(Of cBDRS_IRC2011)
     Implements cBDRS_IRC2011

@@ -212,6 +212,39 @@ Friend Class wBDRS_AA_L_07_CBoxStress
 End Class
 
 ''' <summary>
+''' Follows the same forwarding pattern for cBDRS_AA_L_07_CBox2Flex, with only the Double-valued
+''' capacity get and set.
+''' </summary>
+Friend Class wBDRS_AA_L_07_CBox2Flex
+    Inherits cWrapper(Of cBDRS_AA_L_07_CBox2Flex)
+    Implements cBDRS_AA_L_07_CBox2Flex
+
+    Private Function GetCapacityParam(ByVal RequestName As String, ByVal Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_AA_L_07_CBox2Flex.GetCapacityParam
+
+
+        GetCapacityParam = ObjInner.GetCapacityParam(RequestName, Item, Value)
+
+
+    End Function
+
+
+    Private Function SetCapacityParam(ByVal RequestName As String, ByVal Item As Integer, ByVal Value As Double) As Integer Implements cBDRS_AA_L_07_CBox2Flex.SetCapacityParam
+
+
+        SetCapacityParam = ObjInner.SetCapacityParam(RequestName, Item, Value)
+
+
+    End Function
+
+    Public Sub New(ByVal channelName As String)
+
+        MyBase.New(channelName)
+
+    End Sub
+
+End Class
+
+''' <summary>
 ''' Follows the same forwarding pattern for cBDRS_AA_L_07_CBox2FlexRt, with only the Double-valued
 ''' capacity get and set.
 ''' </summary>
@@ -265,6 +298,56 @@ Friend Class wBDRS_AA_L_07_CBox2MinBarRt
 
 
         SetCapacityParam = ObjInner.SetCapacityParam(RequestName, Item, Value)
+
+
+    End Function
+
+    Public Sub New(ByVal channelName As String)
+
+        MyBase.New(channelName)
+
+    End Sub
+
+End Class
+
+''' <summary>
+''' Offers both Double and String capacity access, like wBDRS_AA_L_07_CBoxShear.
+''' </summary>
+Friend Class wBDRS_AA_L_07_CBox2Shear
+    Inherits cWrapper(Of cBDRS_AA_L_07_CBox2Shear)
+    Implements cBDRS_AA_L_07_CBox2Shear
+
+    Private Function GetCapacityParam(ByVal RequestName As String, ByVal Item As Integer, ByRef Value As Double) As Integer Implements cBDRS_AA_L_07_CBox2Shear.GetCapacityParam
+
+
+        GetCapacityParam = ObjInner.GetCapacityParam(RequestName, Item, Value)
+
+
+    End Function
+
+
+    Private Function GetCapacityParamString(ByVal RequestName As String, ByVal Item As Integer, ByRef Value As String) As Integer Implements cBDRS_AA_L_07_CBox2Shear.GetCapacityParamString
+
+
+        GetCapacityParamString = ObjInner.GetCapacityParamString(RequestName, Item, Value)
+
+
+    End Function
+
+
+    Private Function SetCapacityParam(ByVal RequestName As String, ByVal Item As Integer, ByVal Value As Double) As Integer Implements cBDRS_AA_L_07_CBox2Shear.SetCapacityParam
+
+
+        SetCapacityParam = ObjInner.SetCapacityParam(RequestName, Item, Value)
+
+
+    End Function
+
+
+    Private Function SetCapacityParamString(ByVal RequestName As String, ByVal Item As Integer, ByVal Value As String) As Integer Implements cBDRS_AA_L_07_CBox2Shear.SetCapacityParamString
+
+
+        SetCapacityParamString = ObjInner.SetCapacityParamString(RequestName, Item, Value)
 
 
     End Function
