@@ -33,19 +33,12 @@ Public Class ApiTests
     ''' </summary>
     Private Sub CheckGroup(Of T)(ByVal Group As T, ByVal Seed As Integer)
         Dim Iface As Type = GetType(T)
-        Assert.Equal(0, CallOn(Group, Iface, "SetCheckType", RequestName, Seed))
-        Dim Args() As Object = {RequestName, -1}
-        Assert.Equal(0, CallOn(Group, Iface, "GetCheckType", Args))
-        Assert.Equal(Seed, Args(1))
-        If Iface.GetMethod("SetLiveLoadDistrib") IsNot Nothing Then
-            Assert.Equal(0, CallOn(Group, Iface, "SetLiveLoadDistrib", RequestName, Item, Seed + 0.5))
-            Args = {RequestName, Item, -1.0}
-            Assert.Equal(0, CallOn(Group, Iface, "GetLiveLoadDistrib", Args))
-            Assert.Equal(Seed + 0.5, Args(2))
-        End If
-
         Dim Children = Iface.GetProperties()
         For Pass As Integer = 0 To 1
+            RoundTrip(Pass, Group, Iface, "CheckType", New Object() {RequestName}, Seed * 11, -1)
+            If Iface.GetMethod("SetLiveLoadDistrib") IsNot Nothing Then
+                RoundTrip(Pass, Group, Iface, "LiveLoadDistrib", New Object() {RequestName, Item}, Seed + 0.5, -1.0)
+            End If
             For Index As Integer = 0 To Children.Length - 1
                 Dim Child As Object = Children(Index).GetValue(Group)
                 Dim ChildType As Type = Children(Index).PropertyType
@@ -106,20 +99,20 @@ Public Class ApiTests
     <Fact> Public Sub ConcreteDesignCodes()
         Dim Codes = GetType(cApi).GetProperties().Where(Function(P) P.PropertyType.Name.StartsWith("cDCo")).ToArray()
         Assert.Equal(10, Codes.Length)
-        For Index As Integer = 0 To Codes.Length - 1
-            Dim Code As Object = Codes(Index).GetValue(m_Api)
-            Assert.Equal(0, CallOn(Code, Codes(Index).PropertyType, "SetPreference", Item, Index + 0.5))
-            Assert.Equal(0, CallOn(Code, Codes(Index).PropertyType, "SetOverwrite", "Frame1", Item, Index + 0.25, Type.Missing))
-        Next
-        For Index As Integer = 0 To Codes.Length - 1
-            Dim Code As Object = Codes(Index).GetValue(m_Api)
-            Dim Args() As Object = {Item, -1.0}
-            Assert.Equal(0, CallOn(Code, Codes(Index).PropertyType, "GetPreference", Args))
-            Assert.Equal(Index + 0.5, Args(1))
-            Args = {"Frame1", Item, -1.0, True}
-            Assert.Equal(0, CallOn(Code, Codes(Index).PropertyType, "GetOverwrite", Args))
-            Assert.Equal(Index + 0.25, Args(2))
-            Assert.Equal(False, Args(3))
+        For Pass As Integer = 0 To 1
+            For Index As Integer = 0 To Codes.Length - 1
+                Dim Code As Object = Codes(Index).GetValue(m_Api)
+                Dim CodeType As Type = Codes(Index).PropertyType
+                RoundTrip(Pass, Code, CodeType, "Preference", New Object() {Item}, Index + 0.5, -1.0)
+                If Pass = 0 Then
+                    Assert.Equal(0, CallOn(Code, CodeType, "SetOverwrite", "Frame1", Item, Index + 0.25, Type.Missing))
+                Else
+                    Dim Args() As Object = {"Frame1", Item, -1.0, True}
+                    Assert.Equal(0, CallOn(Code, CodeType, "GetOverwrite", Args))
+                    Assert.Equal(Index + 0.25, Args(2))
+                    Assert.Equal(False, Args(3))
+                End If
+            Next
         Next
     End Sub
 
