@@ -20,10 +20,10 @@ Public Interface cBridgeCrossDiaphragm
     Function Delete(ByVal Name As String) As Integer
 
     ''' <summary>
-    ''' DType is taken ByVal, so no value can come back through it.
+    ''' The type of the cross diaphragm comes back through DType.
     ''' </summary>
     <System.Runtime.InteropServices.DispId(5)> _
-    Function GetCrossDiaphragmType(ByVal Name As String, ByVal DType As Integer) As Integer
+    Function GetCrossDiaphragmType(ByVal Name As String, ByRef DType As Integer) As Integer
 
     ''' <summary>
     ''' When DType is omitted, 0 is compiled into the call.
